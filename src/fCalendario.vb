@@ -12,7 +12,7 @@ Friend Class fCalendario
     Private mDia As Short
     Private mMes As Short
     Private mAno As Short
-    Public lblDia As VB6ControlArray(Of VB6Label)
+    Public WithEvents lblDia As VB6ControlArray(Of VB6Label)
     Public lblDSem As VB6ControlArray(Of VB6Label)
 
     Public Sub Exibe()
@@ -45,7 +45,7 @@ Friend Class fCalendario
         If UnloadMode <> 1 Then gsData = ""
     End Sub
 
-    Private Sub lblDia_Click(ByRef Index As Short)
+    Private Sub lblDia_Click(ByRef Index As Short) Handles lblDia.Click
         sMarcaDia(Index)
         ' This relies on mDia having just been set from the clicked caption by sMarcaDia.
         mData = VB6Methods.Format6(mDia & "/" & mMes & "/" & mAno, "dd/mm/yyyy", 0, 0)
