@@ -117,7 +117,7 @@ Friend Class fCalendario
             lblDia(iAux).Caption = iAuxDia
             lblDia(iAux).Enabled = True
 
-            vData = VB6Methods.Format6(CStr(iAuxDia) & "/" & vMesValidacao & "/" & vAnoValidacao, "dd/mm/yyyy", 0, 0)
+            vData = VB6Methods.Format6(iAuxDia & "/" & vMesValidacao & "/" & vAnoValidacao, "dd/mm/yyyy", 0, 0)
 
             vWeekDayCont = vWeekDayCont + 1
             iAuxDia = iAuxDia + 1
